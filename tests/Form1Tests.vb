@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Xunit
-
 ' Every test that shows a form stays in this one class: Mono's Windows Forms must not run on two
 ' threads at once. Each dialog is answered from a Timer that ticks while it is open.
 Public Class Form1Tests
@@ -30,7 +26,7 @@ Public Class Form1Tests
     End Function
 
     ' Types the path into the dialog's file-name box and presses the button.
-    Private Shared Sub FileDialog(form As Form1, item As ToolStripMenuItem, title As String, file As String, button As String)
+    Private Shared Sub FileDialog(item As ToolStripMenuItem, title As String, file As String, button As String)
         Answer(title, AddressOf item.PerformClick,
                Sub(dialog)
                    Find(Of ComboBox)(dialog, "PRINCE.SAV").Text = file
@@ -44,7 +40,7 @@ Public Class Form1Tests
         Dim form As New Form1
         form.Show()
         form.lives.Value = 9
-        FileDialog(form, form.OpenToolStripMenuItem, "Open File", file, "Open")
+        FileDialog(form.OpenToolStripMenuItem, "Open File", file, "Open")
         Return form
     End Function
 
@@ -83,7 +79,7 @@ Public Class Form1Tests
             form.lives.Value = 9
             form.time_left_minutes.Value = 30
             form.time_left_seconds.Value = 50
-            FileDialog(form, form.SaveToolStripMenuItem, "Save File", file, "Save")
+            FileDialog(form.SaveToolStripMenuItem, "Save File", file, "Save")
         End Using
         Assert.Equal(New Byte() {&H1E, 0, &H80, 2, 7, 0, 9, 0}, IO.File.ReadAllBytes(file))
     End Sub
@@ -98,9 +94,9 @@ Public Class Form1Tests
         Using form As New Form1
             form.Show()
             form.level.Value = 7
-            FileDialog(form, form.OpenToolStripMenuItem, "Open File", file, "Cancel")
+            FileDialog(form.OpenToolStripMenuItem, "Open File", file, "Cancel")
             Assert.Equal(7D, form.level.Value)
-            FileDialog(form, form.SaveToolStripMenuItem, "Save File", file, "Cancel")
+            FileDialog(form.SaveToolStripMenuItem, "Save File", file, "Cancel")
         End Using
         Assert.Equal(bytes, IO.File.ReadAllBytes(file))
     End Sub
