@@ -7,7 +7,7 @@ Public Class Form1
         OpenDialog.Filter = "Prince of Persia 1 (*.SAV)|*.SAV"
         OpenDialog.FileName = "PRINCE.SAV"
         OpenDialog.FilterIndex = 0
-        OpenDialog.InitialDirectory = "MyDocuments"
+        OpenDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         OpenDialog.CheckFileExists = True
         OpenDialog.CheckPathExists = True
         If OpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -37,7 +37,7 @@ Public Class Form1
 
             ' Byte 3 counts 20-second units and byte 2 holds the rest as a fraction of 20 scaled
             ' to 0-255; 2 and 128 give 40 + 10 = 50 seconds.
-            time_left_seconds.Value = (data(3) * 20) + (Math.Floor(data(2) / 255 * 20))
+            time_left_seconds.Value = (data(3) * 20) + (Math.Round(data(2) / 255 * 20))
             pBar1.PerformStep()
 
             pBar1.Value = 1

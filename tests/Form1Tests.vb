@@ -61,6 +61,10 @@ Public Class Form1Tests
         Using form = OpenBytes(&H2D, 0, &H80, 2, 3, 0, 4, 0)
             Assert.Equal({3D, 4D, 45D, 50D}, {form.level.Value, form.lives.Value, form.time_left_minutes.Value, form.time_left_seconds.Value})
         End Using
+        ' Saving 3 seconds writes 38 to byte 2.
+        Using form = OpenBytes(0, 0, 38, 0, 1, 0, 1, 0)
+            Assert.Equal(3D, form.time_left_seconds.Value)
+        End Using
     End Sub
 
     <Fact>
