@@ -32,7 +32,7 @@ Public Class Form1
 
             ' Minutes are little-endian over bytes 0 and 1; the control stops at 255, so saving
             ' zeroes byte 1.
-            time_left_minutes.Value = ((data(0) * 1) + (data(1) * 256))
+            time_left_minutes.Value = data(0) + (data(1) * 256)
             pBar1.PerformStep()
 
             ' Byte 3 counts 20-second units and byte 2 holds the rest as a fraction of 20 scaled
@@ -71,7 +71,7 @@ Public Class Form1
             data(0) = time_left_minutes.Value
             pBar1.PerformStep()
 
-            data(1) = Hex(0)
+            data(1) = 0
             pBar1.PerformStep()
 
             data(3) = Math.Floor(time_left_seconds.Value / 20)
@@ -85,13 +85,13 @@ Public Class Form1
             data(4) = level.Value
             pBar1.PerformStep()
 
-            data(5) = Hex(0)
+            data(5) = 0
             pBar1.PerformStep()
 
             data(6) = lives.Value
             pBar1.PerformStep()
 
-            data(5) = Hex(0)
+            data(5) = 0
 
             pBar1.Value = 1
 
